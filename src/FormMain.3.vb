@@ -271,10 +271,10 @@ Partial Public Class FormMain
                 ' fileLastUpdate starts at DateTime.MinValue, so the first tick that finds the
                 ' file always loads it. After that it reloads only when LastWriteTime changes.
                 If fileLastUpdate <> lastWriteTime Then
-                    ' The time is stored before loading. If the load or update then throws, the
-                    ' same file is not read again until its write time changes.
-                    fileLastUpdate = lastWriteTime
+                    ' The time is stored only after the load. If the file cannot be opened yet
+                    ' (the writer still holds it), the next tick reads it again.
                     Call LoadEventData()
+                    fileLastUpdate = lastWriteTime
                     Call UpdateBoard()
                 End If
             Else

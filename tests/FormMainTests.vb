@@ -77,6 +77,13 @@ Public Class FormMainTests
         Assert.Equal("Final", LabelText(board, "LabelResultType"))
         Assert.Equal("Jiro", LabelText(board, "LabelName1"))
         AssertRowsEmpty(board, 2, 3)
+
+        WriteResults("#Cup|A|Final", "1|Saburo|G|6|2:00.000|19.6")
+        Using writer As New FileStream("resultBoard.txt", FileMode.Open, FileAccess.Write, FileShare.None)
+            Tick(board)
+        End Using
+        Tick(board)
+        Assert.Equal("Saburo", LabelText(board, "LabelName1"))
     End Sub
 
     <Fact>
