@@ -232,7 +232,7 @@ Partial Public Class FormMain
                         Else
                             ' A data row needs six tab-separated fields: position, name, the value
                             ' kept in Name_add, laps, race time, and the value kept in
-                            ' FirstLapTime. A row with fewer fields, or with text that CInt or
+                            ' BestLapTime. A row with fewer fields, or with text that CInt or
                             ' CDbl cannot convert, throws. That stops the read, and the rows
                             ' before it stay.
                             dataItems = lineText.Split(ControlChars.Tab)
@@ -246,7 +246,7 @@ Partial Public Class FormMain
                             runInfo.RaceTime = dataItems(4)
                             ' CDbl reads the number with the current culture, so the decimal
                             ' separator must match the machine's settings.
-                            runInfo.FirstLapTime = CDbl(dataItems(5))
+                            runInfo.BestLapTime = CDbl(dataItems(5))
                             RunInfos.Add(runInfo)
                         End If
                     End If
@@ -361,7 +361,7 @@ Partial Public Class FormMain
 
     ''' <summary>
     ''' One result row as read from the file. Pos, Name, Name_add and RaceTime keep the field text
-    ''' unchanged. Lap and FirstLapTime are converted when read.
+    ''' unchanged. Lap and BestLapTime are converted when read.
     ''' </summary>
     Public Class CRunInfo
         Public Property Pos As String
@@ -369,7 +369,7 @@ Partial Public Class FormMain
         Public Property Name_add As String
         Public Property Lap As Integer
         Public Property RaceTime As String
-        Public Property FirstLapTime As Double
+        Public Property BestLapTime As Double
 
     End Class
 End Class
